@@ -1,0 +1,4 @@
+Partial Public Class EnseiLanc
+    Inherits System.Windows.Forms.Form
+
+End Class
