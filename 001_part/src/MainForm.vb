@@ -8,8 +8,8 @@ Public Class MainForm
 
         ' A window that is already visible is not shown again; the user gets an "already open"
         ' error instead.
-        If Not 艦これカウンター.agou.Visible Then
-            艦これカウンター.agou.Show()
+        If Not 艦これカウンター.OperationACounterForm.Visible Then
+            艦これカウンター.OperationACounterForm.Show()
         Else
             MessageBox.Show("既に開いています", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
