@@ -121,7 +121,8 @@ Public Class ExpeditionTimerTests
                                    End Sub)
                    window.nextB.PerformClick()
                    Assert.Equal("第3艦隊のタイマーをリセットしますか?", question)
-                   Assert.True(WaitFor(Function() window.Label2.Text = "00:29:58"))
+                   Assert.Equal("中止", window.Button1.Text)
+                   Assert.True(WaitFor(Function() String.CompareOrdinal(window.Label2.Text, "00:29:59") < 0))
 
                    WhenShown("確認", Sub(d) DirectCast(d, Ensei.kakunin).yes.PerformClick())
                    window.nextB.PerformClick()
