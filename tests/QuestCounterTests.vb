@@ -161,6 +161,16 @@ Public Class QuestCounterTests
                    main.Button1.PerformClick()
                    f = Counter.My.Forms.Free
                    Assert.Equal({"輸送船", "1", "2", "4", "メモ"}, {f.LabelBox1.Text, f.CurrentBox1.Text, f.TargetBox1.Text, f.CurrentBox2.Text, f.MemoBox.Text})
+                   ' After a restart a typo still puts back the loaded target.
+                   message = ExpectError()
+                   f.TargetBox1.Text = "x"
+                   Assert.Equal({"2", "2"}, {f.TargetBox1.Text, CStr(Settings.m1)})
+                   ' A target box cleared while typing is no goal, and the arrows still count.
+                   f.TargetBox1.Text = ""
+                   f.IncrementButton1.PerformClick()
+                   Assert.Equal("2", f.CurrentBox1.Text)
+                   f.DecrementButton1.PerformClick()
+                   Assert.Equal("1", f.CurrentBox1.Text)
 
                    f.Button1.PerformClick()
                    Assert.Equal({"輸送船", "0", "0", "0", "メモ"}, {f.LabelBox1.Text, f.CurrentBox1.Text, f.TargetBox1.Text, f.CurrentBox2.Text, f.MemoBox.Text})
@@ -219,7 +229,9 @@ Public Class QuestCounterTests
                    Assert.Equal({"B", "0", "5"}, {f.LabelBox2.Text, f.CurrentBox2.Text, f.TargetBox2.Text})
                    Assert.Equal({"C", "0", "0"}, {f.LabelBox3.Text, f.CurrentBox3.Text, f.TargetBox3.Text})
 
-                   ' Set and add are not capped at the target.
+                   ' Set and add are not capped at the target, and the recheck of all rows passes
+                   ' over a target box cleared while typing.
+                   f.TargetBox1.Text = ""
                    Answer("7", Function(d) d.AddButton)
                    DoubleClick(f.CurrentBox2)
                    Assert.Equal("CLEAR!", f.CurrentBox2.Text)

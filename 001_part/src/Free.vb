@@ -10,8 +10,8 @@ Public Class Free
     ''' </summary>
     Dim Counts(10) As Long
     ''' <summary>
-    ''' Last target accepted by each row's TextChanged handler, used to put the box back after
-    ''' rejected input. Index 0 is row 1.
+    ''' Last target loaded by Free_Load or accepted by each row's TextChanged handler, used to put
+    ''' the box back after rejected input. Index 0 is row 1.
     ''' </summary>
     Dim PreviousTargets(10) As Long
     ''' <summary>
@@ -116,6 +116,17 @@ Public Class Free
         TargetBox8.Text = My.Settings.m8
         TargetBox9.Text = My.Settings.m9
         TargetBox10.Text = My.Settings.m10
+        ' The target handlers are idle here, so rejected input is put back to these loaded targets.
+        PreviousTargets(0) = My.Settings.m1
+        PreviousTargets(1) = My.Settings.m2
+        PreviousTargets(2) = My.Settings.m3
+        PreviousTargets(3) = My.Settings.m4
+        PreviousTargets(4) = My.Settings.m5
+        PreviousTargets(5) = My.Settings.m6
+        PreviousTargets(6) = My.Settings.m7
+        PreviousTargets(7) = My.Settings.m8
+        PreviousTargets(8) = My.Settings.m9
+        PreviousTargets(9) = My.Settings.m10
 
         MemoBox.Text = My.Settings.memo
 
@@ -218,9 +229,9 @@ Public Class Free
     ''' </summary>
     Private Sub IncrementButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton1.Click
         My.Settings.g1 = My.Settings.g1 + 1
-        ' Or does not short-circuit, and both tests convert the target text to a number. The
-        ' target box must therefore hold a number when the button is pressed.
-        If TargetBox1.Text = 0 Or My.Settings.g1 < TargetBox1.Text Then
+        ' A target box cleared while typing counts as no goal; OrElse stops before the empty text
+        ' would be converted to a number.
+        If TargetBox1.Text = "" OrElse TargetBox1.Text = 0 OrElse My.Settings.g1 < TargetBox1.Text Then
             CurrentBox1.Text = My.Settings.g1
         Else
             CurrentBox1.Text = "CLEAR!"
@@ -235,7 +246,7 @@ Public Class Free
     ''' </summary>
     Private Sub IncrementButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton2.Click
         My.Settings.g2 = My.Settings.g2 + 1
-        If TargetBox2.Text = 0 Or My.Settings.g2 < TargetBox2.Text Then
+        If TargetBox2.Text = "" OrElse TargetBox2.Text = 0 OrElse My.Settings.g2 < TargetBox2.Text Then
             CurrentBox2.Text = My.Settings.g2
         Else
             CurrentBox2.Text = "CLEAR!"
@@ -246,7 +257,7 @@ Public Class Free
 
     Private Sub IncrementButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton3.Click
         My.Settings.g3 = My.Settings.g3 + 1
-        If TargetBox3.Text = 0 Or My.Settings.g3 < TargetBox3.Text Then
+        If TargetBox3.Text = "" OrElse TargetBox3.Text = 0 OrElse My.Settings.g3 < TargetBox3.Text Then
             CurrentBox3.Text = My.Settings.g3
         Else
             CurrentBox3.Text = "CLEAR!"
@@ -258,7 +269,7 @@ Public Class Free
 
     Private Sub IncrementButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton4.Click
         My.Settings.g4 = My.Settings.g4 + 1
-        If TargetBox4.Text = 0 Or My.Settings.g4 < TargetBox4.Text Then
+        If TargetBox4.Text = "" OrElse TargetBox4.Text = 0 OrElse My.Settings.g4 < TargetBox4.Text Then
             CurrentBox4.Text = My.Settings.g4
         Else
             CurrentBox4.Text = "CLEAR!"
@@ -270,7 +281,7 @@ Public Class Free
 
     Private Sub IncrementButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton5.Click
         My.Settings.g5 = My.Settings.g5 + 1
-        If TargetBox5.Text = 0 Or My.Settings.g5 < TargetBox5.Text Then
+        If TargetBox5.Text = "" OrElse TargetBox5.Text = 0 OrElse My.Settings.g5 < TargetBox5.Text Then
             CurrentBox5.Text = My.Settings.g5
         Else
             CurrentBox5.Text = "CLEAR!"
@@ -282,7 +293,7 @@ Public Class Free
 
     Private Sub IncrementButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton6.Click
         My.Settings.g6 = My.Settings.g6 + 1
-        If TargetBox6.Text = 0 Or My.Settings.g6 < TargetBox6.Text Then
+        If TargetBox6.Text = "" OrElse TargetBox6.Text = 0 OrElse My.Settings.g6 < TargetBox6.Text Then
             CurrentBox6.Text = My.Settings.g6
         Else
             CurrentBox6.Text = "CLEAR!"
@@ -294,7 +305,7 @@ Public Class Free
 
     Private Sub IncrementButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton7.Click
         My.Settings.g7 = My.Settings.g7 + 1
-        If TargetBox7.Text = 0 Or My.Settings.g7 < TargetBox7.Text Then
+        If TargetBox7.Text = "" OrElse TargetBox7.Text = 0 OrElse My.Settings.g7 < TargetBox7.Text Then
             CurrentBox7.Text = My.Settings.g7
         Else
             CurrentBox7.Text = "CLEAR!"
@@ -306,7 +317,7 @@ Public Class Free
 
     Private Sub IncrementButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton8.Click
         My.Settings.g8 = My.Settings.g8 + 1
-        If TargetBox8.Text = 0 Or My.Settings.g8 < TargetBox8.Text Then
+        If TargetBox8.Text = "" OrElse TargetBox8.Text = 0 OrElse My.Settings.g8 < TargetBox8.Text Then
             CurrentBox8.Text = My.Settings.g8
         Else
             CurrentBox8.Text = "CLEAR!"
@@ -318,7 +329,7 @@ Public Class Free
 
     Private Sub IncrementButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton9.Click
         My.Settings.g9 = My.Settings.g9 + 1
-        If TargetBox9.Text = 0 Or My.Settings.g9 < TargetBox9.Text Then
+        If TargetBox9.Text = "" OrElse TargetBox9.Text = 0 OrElse My.Settings.g9 < TargetBox9.Text Then
             CurrentBox9.Text = My.Settings.g9
         Else
             CurrentBox9.Text = "CLEAR!"
@@ -330,7 +341,7 @@ Public Class Free
 
     Private Sub IncrementButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncrementButton10.Click
         My.Settings.g10 = My.Settings.g10 + 1
-        If TargetBox10.Text = 0 Or My.Settings.g10 < TargetBox10.Text Then
+        If TargetBox10.Text = "" OrElse TargetBox10.Text = 0 OrElse My.Settings.g10 < TargetBox10.Text Then
             CurrentBox10.Text = My.Settings.g10
         Else
             CurrentBox10.Text = "CLEAR!"
@@ -347,7 +358,7 @@ Public Class Free
     ''' </summary>
     Private Sub DecrementButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton1.Click
         My.Settings.g1 = My.Settings.g1 - 1
-        If TargetBox1.Text = 0 Or My.Settings.g1 < TargetBox1.Text Then
+        If TargetBox1.Text = "" OrElse TargetBox1.Text = 0 OrElse My.Settings.g1 < TargetBox1.Text Then
             CurrentBox1.Text = My.Settings.g1
         Else
             CurrentBox1.Text = "CLEAR!"
@@ -359,7 +370,7 @@ Public Class Free
 
     Private Sub DecrementButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton2.Click
         My.Settings.g2 = My.Settings.g2 - 1
-        If TargetBox2.Text = 0 Or My.Settings.g2 < TargetBox2.Text Then
+        If TargetBox2.Text = "" OrElse TargetBox2.Text = 0 OrElse My.Settings.g2 < TargetBox2.Text Then
             CurrentBox2.Text = My.Settings.g2
         Else
             CurrentBox2.Text = "CLEAR!"
@@ -370,7 +381,7 @@ Public Class Free
 
     Private Sub DecrementButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton3.Click
         My.Settings.g3 = My.Settings.g3 - 1
-        If TargetBox3.Text = 0 Or My.Settings.g3 < TargetBox3.Text Then
+        If TargetBox3.Text = "" OrElse TargetBox3.Text = 0 OrElse My.Settings.g3 < TargetBox3.Text Then
             CurrentBox3.Text = My.Settings.g3
         Else
             CurrentBox3.Text = "CLEAR!"
@@ -382,7 +393,7 @@ Public Class Free
 
     Private Sub DecrementButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton4.Click
         My.Settings.g4 = My.Settings.g4 - 1
-        If TargetBox4.Text = 0 Or My.Settings.g4 < TargetBox4.Text Then
+        If TargetBox4.Text = "" OrElse TargetBox4.Text = 0 OrElse My.Settings.g4 < TargetBox4.Text Then
             CurrentBox4.Text = My.Settings.g4
         Else
             CurrentBox4.Text = "CLEAR!"
@@ -394,7 +405,7 @@ Public Class Free
 
     Private Sub DecrementButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton5.Click
         My.Settings.g5 = My.Settings.g5 - 1
-        If TargetBox5.Text = 0 Or My.Settings.g5 < TargetBox5.Text Then
+        If TargetBox5.Text = "" OrElse TargetBox5.Text = 0 OrElse My.Settings.g5 < TargetBox5.Text Then
             CurrentBox5.Text = My.Settings.g5
         Else
             CurrentBox5.Text = "CLEAR!"
@@ -406,7 +417,7 @@ Public Class Free
 
     Private Sub DecrementButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton6.Click
         My.Settings.g6 = My.Settings.g6 - 1
-        If TargetBox6.Text = 0 Or My.Settings.g6 < TargetBox6.Text Then
+        If TargetBox6.Text = "" OrElse TargetBox6.Text = 0 OrElse My.Settings.g6 < TargetBox6.Text Then
             CurrentBox6.Text = My.Settings.g6
         Else
             CurrentBox6.Text = "CLEAR!"
@@ -418,7 +429,7 @@ Public Class Free
 
     Private Sub DecrementButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton7.Click
         My.Settings.g7 = My.Settings.g7 - 1
-        If TargetBox7.Text = 0 Or My.Settings.g7 < TargetBox7.Text Then
+        If TargetBox7.Text = "" OrElse TargetBox7.Text = 0 OrElse My.Settings.g7 < TargetBox7.Text Then
             CurrentBox7.Text = My.Settings.g7
         Else
             CurrentBox7.Text = "CLEAR!"
@@ -430,7 +441,7 @@ Public Class Free
 
     Private Sub DecrementButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton8.Click
         My.Settings.g8 = My.Settings.g8 - 1
-        If TargetBox8.Text = 0 Or My.Settings.g8 < TargetBox8.Text Then
+        If TargetBox8.Text = "" OrElse TargetBox8.Text = 0 OrElse My.Settings.g8 < TargetBox8.Text Then
             CurrentBox8.Text = My.Settings.g8
         Else
             CurrentBox8.Text = "CLEAR!"
@@ -442,7 +453,7 @@ Public Class Free
 
     Private Sub DecrementButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton9.Click
         My.Settings.g9 = My.Settings.g9 - 1
-        If TargetBox9.Text = 0 Or My.Settings.g9 < TargetBox9.Text Then
+        If TargetBox9.Text = "" OrElse TargetBox9.Text = 0 OrElse My.Settings.g9 < TargetBox9.Text Then
             CurrentBox9.Text = My.Settings.g9
         Else
             CurrentBox9.Text = "CLEAR!"
@@ -454,7 +465,7 @@ Public Class Free
 
     Private Sub DecrementButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecrementButton10.Click
         My.Settings.g10 = My.Settings.g10 - 1
-        If TargetBox10.Text = 0 Or My.Settings.g10 < TargetBox10.Text Then
+        If TargetBox10.Text = "" OrElse TargetBox10.Text = 0 OrElse My.Settings.g10 < TargetBox10.Text Then
             CurrentBox10.Text = My.Settings.g10
         Else
             CurrentBox10.Text = "CLEAR!"
@@ -1320,37 +1331,38 @@ Public Class Free
     End Sub
     ''' <summary>
     ''' Only ever writes CLEAR!. A row below its goal keeps whatever its box already shows. It uses
-    ''' the same rule as Free_Load: a nonzero target and a stored count at or above it.
+    ''' the same rule as Free_Load: a nonzero target and a stored count at or above it. A target box
+    ''' left empty while typing is no goal, and AndAlso stops before its text is converted.
     ''' </summary>
     Sub MarkClearedCounters()
-        If TargetBox1.Text <> 0 And My.Settings.g1 >= TargetBox1.Text Then
+        If TargetBox1.Text <> "" AndAlso TargetBox1.Text <> 0 AndAlso My.Settings.g1 >= TargetBox1.Text Then
             CurrentBox1.Text = "CLEAR!"
         End If
-        If TargetBox2.Text <> 0 And My.Settings.g2 >= TargetBox2.Text Then
+        If TargetBox2.Text <> "" AndAlso TargetBox2.Text <> 0 AndAlso My.Settings.g2 >= TargetBox2.Text Then
             CurrentBox2.Text = "CLEAR!"
         End If
-        If TargetBox3.Text <> 0 And My.Settings.g3 >= TargetBox3.Text Then
+        If TargetBox3.Text <> "" AndAlso TargetBox3.Text <> 0 AndAlso My.Settings.g3 >= TargetBox3.Text Then
             CurrentBox3.Text = "CLEAR!"
         End If
-        If TargetBox4.Text <> 0 And My.Settings.g4 >= TargetBox4.Text Then
+        If TargetBox4.Text <> "" AndAlso TargetBox4.Text <> 0 AndAlso My.Settings.g4 >= TargetBox4.Text Then
             CurrentBox4.Text = "CLEAR!"
         End If
-        If TargetBox5.Text <> 0 And My.Settings.g5 >= TargetBox5.Text Then
+        If TargetBox5.Text <> "" AndAlso TargetBox5.Text <> 0 AndAlso My.Settings.g5 >= TargetBox5.Text Then
             CurrentBox5.Text = "CLEAR!"
         End If
-        If TargetBox6.Text <> 0 And My.Settings.g6 >= TargetBox6.Text Then
+        If TargetBox6.Text <> "" AndAlso TargetBox6.Text <> 0 AndAlso My.Settings.g6 >= TargetBox6.Text Then
             CurrentBox6.Text = "CLEAR!"
         End If
-        If TargetBox7.Text <> 0 And My.Settings.g7 >= TargetBox7.Text Then
+        If TargetBox7.Text <> "" AndAlso TargetBox7.Text <> 0 AndAlso My.Settings.g7 >= TargetBox7.Text Then
             CurrentBox7.Text = "CLEAR!"
         End If
-        If TargetBox8.Text <> 0 And My.Settings.g8 >= TargetBox8.Text Then
+        If TargetBox8.Text <> "" AndAlso TargetBox8.Text <> 0 AndAlso My.Settings.g8 >= TargetBox8.Text Then
             CurrentBox8.Text = "CLEAR!"
         End If
-        If TargetBox9.Text <> 0 And My.Settings.g9 >= TargetBox9.Text Then
+        If TargetBox9.Text <> "" AndAlso TargetBox9.Text <> 0 AndAlso My.Settings.g9 >= TargetBox9.Text Then
             CurrentBox9.Text = "CLEAR!"
         End If
-        If TargetBox10.Text <> 0 And My.Settings.g10 >= TargetBox10.Text Then
+        If TargetBox10.Text <> "" AndAlso TargetBox10.Text <> 0 AndAlso My.Settings.g10 >= TargetBox10.Text Then
             CurrentBox10.Text = "CLEAR!"
         End If
     End Sub

@@ -67,6 +67,8 @@ Public Class SeriesICounterForm
     Sub RefreshClearStatus()
         If My.Settings.s6 >= 20 Then
             CountBox.Text = "CLEAR!"
+            ' Pinned at 20 as the up button does, so a set or add past it is not left above.
+            My.Settings.s6 = 20
         End If
     End Sub
 

@@ -67,6 +67,8 @@ Public Class rogou
     Sub RefreshClearStatus()
         If My.Settings.s1 >= 50 Then
             CountBox.Text = "CLEAR!"
+            ' Pinned at 50 as the up button does, so a set or add past it is not left above.
+            My.Settings.s1 = 50
         End If
     End Sub
 
