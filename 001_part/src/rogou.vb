@@ -1,6 +1,5 @@
 Public Class rogou
 
-    Private hs1 As Long
     Sub ResetCount() 'リセット
 
         My.Settings.s1 = 0
