@@ -19,7 +19,7 @@ Public Class ExpeditionTimerTests
     ''' <summary>
     ''' Pumps messages for the given seconds and returns what the countdown shows then.
     ''' </summary>
-    Private Shared Function ShownAfter(window As Ensei.FornK2, seconds As Double) As String
+    Private Shared Function ShownAfter(window As Ensei.FormK2, seconds As Double) As String
         WaitFor(Function() False, seconds)
         Return window.Label2.Text
     End Function
@@ -36,13 +36,13 @@ Public Class ExpeditionTimerTests
 
                    launcher.k1i1.PerformClick()
                    Assert.Equal({"第二艦隊", "練習航海", "Lv1/Lv--", "00:15:00"}, {launcher.kantainum.Text, launcher.namel.Text, launcher.Lvl.Text, launcher.Timel.Text})
-                   Assert.Equal("00:15:00", Ensei.My.Forms.FornK2.Label2.Text)
+                   Assert.Equal("00:15:00", Ensei.My.Forms.FormK2.Label2.Text)
 
                    Dim message = ExpectError()
                    launcher.k1i2.PerformClick()
                    Assert.Equal("第二艦隊のタイマーは起動中です", message.Value)
                    Assert.Equal("練習航海", launcher.namel.Text)
-                   Assert.Equal("00:15:00", Ensei.My.Forms.FornK2.Label2.Text)
+                   Assert.Equal("00:15:00", Ensei.My.Forms.FormK2.Label2.Text)
                End Sub)
     End Sub
 
@@ -74,7 +74,7 @@ Public Class ExpeditionTimerTests
         Ui.Run(Sub()
                    Dim launcher = StartLauncher()
                    launcher.k1i1.PerformClick()
-                   Dim window = Ensei.My.Forms.FornK2
+                   Dim window = Ensei.My.Forms.FormK2
                    Dim player = Field(window, "player")
 
                    window.Button1.PerformClick()
@@ -101,7 +101,7 @@ Public Class ExpeditionTimerTests
                    window.Close()
                    Assert.Null(player.GetValue(window))
                    launcher.k1i2.PerformClick()
-                   Assert.Equal("00:30:00", Ensei.My.Forms.FornK2.Label2.Text)
+                   Assert.Equal("00:30:00", Ensei.My.Forms.FormK2.Label2.Text)
                End Sub)
     End Sub
 
@@ -109,7 +109,7 @@ Public Class ExpeditionTimerTests
     Sub K4_SmallResetAsksFirst()
         Ui.Run(Sub()
                    StartLauncher().k2i2.PerformClick()
-                   Dim window = Ensei.My.Forms.Formk3
+                   Dim window = Ensei.My.Forms.FormK3
                    window.Button1.PerformClick()
                    Assert.True(WaitFor(Function() window.Label2.Text = "00:29:59"))
 

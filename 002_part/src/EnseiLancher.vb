@@ -88,7 +88,7 @@ Partial Public Class EnseiLanc
                 ' left in TimeMemory from the previous start.
                 Call timeset()
                 enseiDB.tim2 = TimeMemory
-                FornK2.Show()
+                FormK2.Show()
             Else
                 ' On refusal the labels keep the earlier selection, because kakunin is not called
                 ' on this path.
@@ -97,14 +97,14 @@ Partial Public Class EnseiLanc
         End If
 
         If kantai = 3 Then
-            ' Same steps and order as the second fleet, using timer3, tim3 and Formk3.
+            ' Same steps and order as the second fleet, using timer3, tim3 and FormK3.
             If enseiDB.timer3 = 0 Then
                 Call kakunin()
                 enseiDB.timer3 = 1
                 Call timeset()
                 ' Same rule as for tim2: TimeMemory must already hold this selection's seconds.
                 enseiDB.tim3 = TimeMemory
-                Formk3.Show()
+                FormK3.Show()
             Else
                 MessageBox.Show("第三艦隊のタイマーは起動中です", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If

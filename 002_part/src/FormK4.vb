@@ -14,7 +14,7 @@ Public Class FormK4
     'サウンドプレイヤのオブジェクトを参照するフィールドを初期化
     Private player As Media.SoundPlayer = Nothing
 
-    Private Sub FornK4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormK4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting Checked raises CheckedChanged, which applies TopMost as the form loads.
         If My.Settings.topmost4 = 1 Then
             CheckBox1.Checked = True
@@ -26,7 +26,7 @@ Public Class FormK4
         outTime()
     End Sub
 
-    Private Sub FornK2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormK4_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         timer4 = 0
         ' PlayLooping keeps playing on its own, so the alarm must be stopped when the window
         ' closes.

@@ -1,7 +1,7 @@
 Imports System.Media
 
 
-Public Class FornK2
+Public Class FormK2
 
     Dim time As Integer
     Dim H As Integer = 0 '時間
@@ -15,7 +15,7 @@ Public Class FornK2
 
     Dim player As SoundPlayer = Nothing   'SoundPlayer
 
-    Private Sub FornK2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormK2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Setting Checked raises CheckedChanged, which applies TopMost.
         If My.Settings.topmost2 = 1 Then
             Me.CheckBox1.Checked = True
@@ -26,7 +26,7 @@ Public Class FornK2
         outTime()
     End Sub
 
-    Private Sub FornK2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FormK2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         enseiDB.timer2 = 0
         StopSound()
     End Sub

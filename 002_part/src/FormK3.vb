@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 ''' One countdown window; flag 0 is stopped or paused, 1 is counting, and 2 means the fleet returned
 ''' and the alarm is looping.
 ''' </summary>
-Public Class Formk3
+Public Class FormK3
     Dim time As Integer
     Dim H As Integer = 0
     Dim M As Integer = 0
@@ -14,7 +14,7 @@ Public Class Formk3
     'サウンドプレイヤのオブジェクトを参照するフィールドを初期化
     Private player As Media.SoundPlayer = Nothing
 
-    Private Sub FornK3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormK3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting Checked raises CheckedChanged, which applies TopMost as the form loads.
         If My.Settings.topmost3 = 1 Then
             CheckBox1.Checked = True
@@ -25,7 +25,7 @@ Public Class Formk3
         outTime()
     End Sub
 
-    Private Sub FornK3_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormK3_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         timer3 = 0
         ' PlayLooping keeps playing on its own, so the alarm must be stopped when the window
         ' closes.
