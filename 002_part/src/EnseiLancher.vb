@@ -70,7 +70,7 @@ Partial Public Class EnseiLanc
     ''' Starts the countdown for fleet kantai unless that fleet's flag says it is running. Values
     ''' outside 2 to 4 match no branch, so nothing happens and no message is shown.
     ''' </summary>
-    Sub StertTimer()
+    Sub StartTimer()
 
 
         ' Each fleet branch keeps the same order: show details, mark the fleet busy, compute the
@@ -139,247 +139,247 @@ Partial Public Class EnseiLanc
 #Region "遠征"
     ''' <summary>
     ''' Button kNiM sets kantai to N + 1 and id to M for the first three columns. Here k1i1 to k1i40
-    ''' start the second fleet's timer with ids 1 to 40. Both fields must be set before StertTimer
+    ''' start the second fleet's timer with ids 1 to 40. Both fields must be set before StartTimer
     ''' is called, since it reads them and takes no arguments.
     ''' </summary>
     Private Sub k1i1_Click(sender As System.Object, e As System.EventArgs) Handles k1i1.Click
         kantai = 2
         id = 1
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i2_Click(sender As System.Object, e As System.EventArgs) Handles k1i2.Click
         kantai = 2
         id = 2
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i3_Click(sender As System.Object, e As System.EventArgs) Handles k1i3.Click
         kantai = 2
         id = 3
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i4_Click(sender As System.Object, e As System.EventArgs) Handles k1i4.Click
         kantai = 2
         id = 4
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i5_Click(sender As System.Object, e As System.EventArgs) Handles k1i5.Click
         kantai = 2
         id = 5
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i6_Click(sender As System.Object, e As System.EventArgs) Handles k1i6.Click
         kantai = 2
         id = 6
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i7_Click(sender As System.Object, e As System.EventArgs) Handles k1i7.Click
         kantai = 2
         id = 7
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i8_Click(sender As System.Object, e As System.EventArgs) Handles k1i8.Click
         kantai = 2
         id = 8
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i9_Click(sender As System.Object, e As System.EventArgs) Handles k1i9.Click
         kantai = 2
         id = 9
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i10_Click(sender As System.Object, e As System.EventArgs) Handles k1i10.Click
         kantai = 2
         id = 10
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i11_Click(sender As System.Object, e As System.EventArgs) Handles k1i11.Click
         kantai = 2
         id = 11
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i12_Click(sender As System.Object, e As System.EventArgs) Handles k1i12.Click
         kantai = 2
         id = 12
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i13_Click(sender As System.Object, e As System.EventArgs) Handles k1i13.Click
         kantai = 2
         id = 13
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i14_Click(sender As System.Object, e As System.EventArgs) Handles k1i14.Click
         kantai = 2
         id = 14
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i15_Click(sender As System.Object, e As System.EventArgs) Handles k1i15.Click
         kantai = 2
         id = 15
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i16_Click(sender As System.Object, e As System.EventArgs) Handles k1i16.Click
         kantai = 2
         id = 16
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i17_Click(sender As System.Object, e As System.EventArgs) Handles k1i17.Click
         kantai = 2
         id = 17
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i18_Click(sender As System.Object, e As System.EventArgs) Handles k1i18.Click
         kantai = 2
         id = 18
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i19_Click(sender As System.Object, e As System.EventArgs) Handles k1i19.Click
         kantai = 2
         id = 19
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i20_Click(sender As System.Object, e As System.EventArgs) Handles k1i20.Click
         kantai = 2
         id = 20
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i21_Click(sender As System.Object, e As System.EventArgs) Handles k1i21.Click
         kantai = 2
         id = 21
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i22_Click(sender As System.Object, e As System.EventArgs) Handles k1i22.Click
         kantai = 2
         id = 22
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i23_Click(sender As System.Object, e As System.EventArgs) Handles k1i23.Click
         kantai = 2
         id = 23
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i24_Click(sender As System.Object, e As System.EventArgs) Handles k1i24.Click
         kantai = 2
         id = 24
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i25_Click(sender As System.Object, e As System.EventArgs) Handles k1i25.Click
         kantai = 2
         id = 25
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i26_Click(sender As System.Object, e As System.EventArgs) Handles k1i26.Click
         kantai = 2
         id = 26
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i27_Click(sender As System.Object, e As System.EventArgs) Handles k1i27.Click
         kantai = 2
         id = 27
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i28_Click(sender As System.Object, e As System.EventArgs) Handles k1i28.Click
         kantai = 2
         id = 28
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i29_Click(sender As System.Object, e As System.EventArgs) Handles k1i29.Click
         kantai = 2
         id = 29
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i30_Click(sender As System.Object, e As System.EventArgs) Handles k1i30.Click
         kantai = 2
         id = 30
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i31_Click(sender As System.Object, e As System.EventArgs) Handles k1i31.Click
         kantai = 2
         id = 31
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i32_Click(sender As System.Object, e As System.EventArgs) Handles k1i32.Click
         kantai = 2
         id = 32
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i33_Click(sender As System.Object, e As System.EventArgs) Handles k1i33.Click
         kantai = 2
         id = 33
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i34_Click(sender As System.Object, e As System.EventArgs) Handles k1i34.Click
         kantai = 2
         id = 34
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i35_Click(sender As System.Object, e As System.EventArgs) Handles k1i35.Click
         kantai = 2
         id = 35
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i36_Click(sender As System.Object, e As System.EventArgs) Handles k1i36.Click
         kantai = 2
         id = 36
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i37_Click(sender As System.Object, e As System.EventArgs) Handles k1i37.Click
         kantai = 2
         id = 37
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i38_Click(sender As System.Object, e As System.EventArgs) Handles k1i38.Click
         kantai = 2
         id = 38
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i39_Click(sender As System.Object, e As System.EventArgs) Handles k1i39.Click
         kantai = 2
         id = 39
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k1i40_Click(sender As System.Object, e As System.EventArgs) Handles k1i40.Click
         kantai = 2
         id = 40
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     ''' <summary>
@@ -388,241 +388,241 @@ Partial Public Class EnseiLanc
     Private Sub k2i1_Click(sender As System.Object, e As System.EventArgs) Handles k2i1.Click
         kantai = 3
         id = 1
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i2_Click(sender As System.Object, e As System.EventArgs) Handles k2i2.Click
         kantai = 3
         id = 2
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i3_Click(sender As System.Object, e As System.EventArgs) Handles k2i3.Click
         kantai = 3
         id = 3
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i4_Click(sender As System.Object, e As System.EventArgs) Handles k2i4.Click
         kantai = 3
         id = 4
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i5_Click(sender As System.Object, e As System.EventArgs) Handles k2i5.Click
         kantai = 3
         id = 5
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i6_Click(sender As System.Object, e As System.EventArgs) Handles k2i6.Click
         kantai = 3
         id = 6
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i7_Click(sender As System.Object, e As System.EventArgs) Handles k2i7.Click
         kantai = 3
         id = 7
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i8_Click(sender As System.Object, e As System.EventArgs) Handles k2i8.Click
         kantai = 3
         id = 8
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i9_Click(sender As System.Object, e As System.EventArgs) Handles k2i9.Click
         kantai = 3
         id = 9
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i10_Click(sender As System.Object, e As System.EventArgs) Handles k2i10.Click
         kantai = 3
         id = 10
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i11_Click(sender As System.Object, e As System.EventArgs) Handles k2i11.Click
         kantai = 3
         id = 11
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i12_Click(sender As System.Object, e As System.EventArgs) Handles k2i12.Click
         kantai = 3
         id = 12
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i13_Click(sender As System.Object, e As System.EventArgs) Handles k2i13.Click
         kantai = 3
         id = 13
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i14_Click(sender As System.Object, e As System.EventArgs) Handles k2i14.Click
         kantai = 3
         id = 14
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i15_Click(sender As System.Object, e As System.EventArgs) Handles k2i15.Click
         kantai = 3
         id = 15
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i16_Click(sender As System.Object, e As System.EventArgs) Handles k2i16.Click
         kantai = 3
         id = 16
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i17_Click(sender As System.Object, e As System.EventArgs) Handles k2i17.Click
         kantai = 3
         id = 17
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i18_Click(sender As System.Object, e As System.EventArgs) Handles k2i18.Click
         kantai = 3
         id = 18
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i19_Click(sender As System.Object, e As System.EventArgs) Handles k2i19.Click
         kantai = 3
         id = 19
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i20_Click(sender As System.Object, e As System.EventArgs) Handles k2i20.Click
         kantai = 3
         id = 20
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i21_Click(sender As System.Object, e As System.EventArgs) Handles k2i21.Click
         kantai = 3
         id = 21
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i22_Click(sender As System.Object, e As System.EventArgs) Handles k2i22.Click
         kantai = 3
         id = 22
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i23_Click(sender As System.Object, e As System.EventArgs) Handles k2i23.Click
         kantai = 3
         id = 23
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i24_Click(sender As System.Object, e As System.EventArgs) Handles k2i24.Click
         kantai = 3
         id = 24
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i25_Click(sender As System.Object, e As System.EventArgs) Handles k2i25.Click
         kantai = 3
         id = 25
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i26_Click(sender As System.Object, e As System.EventArgs) Handles k2i26.Click
         kantai = 3
         id = 26
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i27_Click(sender As System.Object, e As System.EventArgs) Handles k2i27.Click
         kantai = 3
         id = 27
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i28_Click(sender As System.Object, e As System.EventArgs) Handles k2i28.Click
         kantai = 3
         id = 28
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i29_Click(sender As System.Object, e As System.EventArgs) Handles k2i29.Click
         kantai = 3
         id = 29
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i30_Click(sender As System.Object, e As System.EventArgs) Handles k2i30.Click
         kantai = 3
         id = 30
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i31_Click(sender As System.Object, e As System.EventArgs) Handles k2i31.Click
         kantai = 3
         id = 31
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i32_Click(sender As System.Object, e As System.EventArgs) Handles k2i32.Click
         kantai = 3
         id = 32
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i33_Click(sender As System.Object, e As System.EventArgs) Handles k2i33.Click
         kantai = 3
         id = 33
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i34_Click(sender As System.Object, e As System.EventArgs) Handles k2i34.Click
         kantai = 3
         id = 34
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i35_Click(sender As System.Object, e As System.EventArgs) Handles k2i35.Click
         kantai = 3
         id = 35
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i36_Click(sender As System.Object, e As System.EventArgs) Handles k2i36.Click
         kantai = 3
         id = 36
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i37_Click(sender As System.Object, e As System.EventArgs) Handles k2i37.Click
         kantai = 3
         id = 37
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i38_Click(sender As System.Object, e As System.EventArgs) Handles k2i38.Click
         kantai = 3
         id = 38
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i39_Click(sender As System.Object, e As System.EventArgs) Handles k2i39.Click
         kantai = 3
         id = 39
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k2i40_Click(sender As System.Object, e As System.EventArgs) Handles k2i40.Click
         kantai = 3
         id = 40
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     ''' <summary>
@@ -631,241 +631,241 @@ Partial Public Class EnseiLanc
     Private Sub k3i1_Click(sender As System.Object, e As System.EventArgs) Handles k3i1.Click
         kantai = 4
         id = 1
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i2_Click(sender As System.Object, e As System.EventArgs) Handles k3i2.Click
         kantai = 4
         id = 2
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i3_Click(sender As System.Object, e As System.EventArgs) Handles k3i3.Click
         kantai = 4
         id = 3
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i4_Click(sender As System.Object, e As System.EventArgs) Handles k3i4.Click
         kantai = 4
         id = 4
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i5_Click(sender As System.Object, e As System.EventArgs) Handles k3i5.Click
         kantai = 4
         id = 5
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i6_Click(sender As System.Object, e As System.EventArgs) Handles k3i6.Click
         kantai = 4
         id = 6
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i7_Click(sender As System.Object, e As System.EventArgs) Handles k3i7.Click
         kantai = 4
         id = 7
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i8_Click(sender As System.Object, e As System.EventArgs) Handles k3i8.Click
         kantai = 4
         id = 8
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i9_Click(sender As System.Object, e As System.EventArgs) Handles k3i9.Click
         kantai = 4
         id = 9
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i10_Click(sender As System.Object, e As System.EventArgs) Handles k3i10.Click
         kantai = 4
         id = 10
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i11_Click(sender As System.Object, e As System.EventArgs) Handles k3i11.Click
         kantai = 4
         id = 11
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i12_Click(sender As System.Object, e As System.EventArgs) Handles k3i12.Click
         kantai = 4
         id = 12
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i13_Click(sender As System.Object, e As System.EventArgs) Handles k3i13.Click
         kantai = 4
         id = 13
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i14_Click(sender As System.Object, e As System.EventArgs) Handles k3i14.Click
         kantai = 4
         id = 14
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i15_Click(sender As System.Object, e As System.EventArgs) Handles k3i15.Click
         kantai = 4
         id = 15
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i16_Click(sender As System.Object, e As System.EventArgs) Handles k3i16.Click
         kantai = 4
         id = 16
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i17_Click(sender As System.Object, e As System.EventArgs) Handles k3i17.Click
         kantai = 4
         id = 17
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i18_Click(sender As System.Object, e As System.EventArgs) Handles k3i18.Click
         kantai = 4
         id = 18
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i19_Click(sender As System.Object, e As System.EventArgs) Handles k3i19.Click
         kantai = 4
         id = 19
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i20_Click(sender As System.Object, e As System.EventArgs) Handles k3i20.Click
         kantai = 4
         id = 20
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i21_Click(sender As System.Object, e As System.EventArgs) Handles k3i21.Click
         kantai = 4
         id = 21
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i22_Click(sender As System.Object, e As System.EventArgs) Handles k3i22.Click
         kantai = 4
         id = 22
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i23_Click(sender As System.Object, e As System.EventArgs) Handles k3i23.Click
         kantai = 4
         id = 23
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i24_Click(sender As System.Object, e As System.EventArgs) Handles k3i24.Click
         kantai = 4
         id = 24
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i25_Click(sender As System.Object, e As System.EventArgs) Handles k3i25.Click
         kantai = 4
         id = 25
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i26_Click(sender As System.Object, e As System.EventArgs) Handles k3i26.Click
         kantai = 4
         id = 26
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i27_Click(sender As System.Object, e As System.EventArgs) Handles k3i27.Click
         kantai = 4
         id = 27
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i28_Click(sender As System.Object, e As System.EventArgs) Handles k3i28.Click
         kantai = 4
         id = 28
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i29_Click(sender As System.Object, e As System.EventArgs) Handles k3i29.Click
         kantai = 4
         id = 29
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i30_Click(sender As System.Object, e As System.EventArgs) Handles k3i30.Click
         kantai = 4
         id = 30
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i31_Click(sender As System.Object, e As System.EventArgs) Handles k3i31.Click
         kantai = 4
         id = 31
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i32_Click(sender As System.Object, e As System.EventArgs) Handles k3i32.Click
         kantai = 4
         id = 32
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i33_Click(sender As System.Object, e As System.EventArgs) Handles k3i33.Click
         kantai = 4
         id = 33
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i34_Click(sender As System.Object, e As System.EventArgs) Handles k3i34.Click
         kantai = 4
         id = 34
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i35_Click(sender As System.Object, e As System.EventArgs) Handles k3i35.Click
         kantai = 4
         id = 35
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i36_Click(sender As System.Object, e As System.EventArgs) Handles k3i36.Click
         kantai = 4
         id = 36
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i37_Click(sender As System.Object, e As System.EventArgs) Handles k3i37.Click
         kantai = 4
         id = 37
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i38_Click(sender As System.Object, e As System.EventArgs) Handles k3i38.Click
         kantai = 4
         id = 38
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i39_Click(sender As System.Object, e As System.EventArgs) Handles k3i39.Click
         kantai = 4
         id = 39
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     Private Sub k3i40_Click(sender As System.Object, e As System.EventArgs) Handles k3i40.Click
         kantai = 4
         id = 40
-        Call StertTimer()
+        Call StartTimer()
     End Sub
 
     ''' <summary>
