@@ -49,7 +49,7 @@ Partial Class EnseiLanc
     Friend WithEvents k1i39 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k1i40 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents aaaaa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents k2Chinjufu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i3 As System.Windows.Forms.ToolStripMenuItem

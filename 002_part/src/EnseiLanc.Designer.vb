@@ -55,7 +55,7 @@ Partial Class EnseiLanc
         Me.k1i39 = New System.Windows.Forms.ToolStripMenuItem()
         Me.k1i40 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Menu2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.aaaaa = New System.Windows.Forms.ToolStripMenuItem()
+        Me.k2Chinjufu = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i3 = New System.Windows.Forms.ToolStripMenuItem()
@@ -64,7 +64,7 @@ Partial Class EnseiLanc
         Me.k2i6 = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.fasasd = New System.Windows.Forms.ToolStripMenuItem()
+        Me.k2Nansei = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i9 = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i10 = New System.Windows.Forms.ToolStripMenuItem()
         Me.k2i11 = New System.Windows.Forms.ToolStripMenuItem()
@@ -406,16 +406,16 @@ Partial Class EnseiLanc
         Me.k1i40.Size = New System.Drawing.Size(279, 30)
         Me.k1i40.Text = "ID40 水上機前線輸送"
         'Menu2
-        Me.Menu2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.aaaaa, Me.fasasd, Me.ToolStripMenuItem26, Me.ToolStripMenuItem35, Me.ToolStripMenuItem44})
+        Me.Menu2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.k2Chinjufu, Me.k2Nansei, Me.ToolStripMenuItem26, Me.ToolStripMenuItem35, Me.ToolStripMenuItem44})
         Me.Menu2.Font = New System.Drawing.Font("Yu Gothic UI", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Menu2.Name = "Menu2"
         Me.Menu2.Size = New System.Drawing.Size(100, 29)
         Me.Menu2.Text = "第三艦隊"
-        'aaaaa
-        Me.aaaaa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.k2i1, Me.k2i2, Me.k2i3, Me.k2i4, Me.k2i5, Me.k2i6, Me.k2i7, Me.k2i8})
-        Me.aaaaa.Name = "aaaaa"
-        Me.aaaaa.Size = New System.Drawing.Size(198, 30)
-        Me.aaaaa.Text = "鎮守府海域"
+        'k2Chinjufu
+        Me.k2Chinjufu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.k2i1, Me.k2i2, Me.k2i3, Me.k2i4, Me.k2i5, Me.k2i6, Me.k2i7, Me.k2i8})
+        Me.k2Chinjufu.Name = "k2Chinjufu"
+        Me.k2Chinjufu.Size = New System.Drawing.Size(198, 30)
+        Me.k2Chinjufu.Text = "鎮守府海域"
         'k2i1
         Me.k2i1.Name = "k2i1"
         Me.k2i1.Size = New System.Drawing.Size(250, 30)
@@ -448,11 +448,11 @@ Partial Class EnseiLanc
         Me.k2i8.Name = "k2i8"
         Me.k2i8.Size = New System.Drawing.Size(250, 30)
         Me.k2i8.Text = "ID8 観艦式"
-        'fasasd
-        Me.fasasd.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.k2i9, Me.k2i10, Me.k2i11, Me.k2i12, Me.k2i13, Me.k2i14, Me.k2i15, Me.k2i16})
-        Me.fasasd.Name = "fasasd"
-        Me.fasasd.Size = New System.Drawing.Size(198, 30)
-        Me.fasasd.Text = "南西諸島海域"
+        'k2Nansei
+        Me.k2Nansei.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.k2i9, Me.k2i10, Me.k2i11, Me.k2i12, Me.k2i13, Me.k2i14, Me.k2i15, Me.k2i16})
+        Me.k2Nansei.Name = "k2Nansei"
+        Me.k2Nansei.Size = New System.Drawing.Size(198, 30)
+        Me.k2Nansei.Text = "南西諸島海域"
         'k2i9
         Me.k2i9.Name = "k2i9"
         Me.k2i9.Size = New System.Drawing.Size(298, 30)

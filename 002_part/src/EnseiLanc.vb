@@ -20,7 +20,7 @@ Partial Class EnseiLanc
     Friend WithEvents k2i6 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i7 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents fasasd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents k2Nansei As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i10 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents k2i11 As System.Windows.Forms.ToolStripMenuItem
