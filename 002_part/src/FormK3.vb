@@ -137,7 +137,6 @@ Public Class FormK3
         If Kzehi = 1 Then
             Timer1.Enabled = False
             StopSound()
-            Timer1.Enabled = False
             flag = 0
             Button1.BackColor = Color.LightSkyBlue
             Button1.Text = "開始"
