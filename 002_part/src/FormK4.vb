@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 ''' <summary>
 ''' One countdown window; flag 0 is stopped or paused, 1 is counting, and 2 means the fleet returned
 ''' and the alarm is looping.
