@@ -1,3 +1,4 @@
+' EnseiLanc's selected expedition and fleet, and its controls: the rest of 第三艦隊 and the first entries of 第四艦隊.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class EnseiLanc
     Inherits System.Windows.Forms.Form

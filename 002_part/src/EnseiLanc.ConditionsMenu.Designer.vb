@@ -1,3 +1,4 @@
+' EnseiLanc's controls: the rest of 条件確認のみ.
 Partial Class EnseiLanc
     Inherits System.Windows.Forms.Form
 

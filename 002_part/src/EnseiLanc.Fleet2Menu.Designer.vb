@@ -1,3 +1,4 @@
+' EnseiLanc's controls: the menu strip, the 第二艦隊 menu and the first entries of 第三艦隊.
 Partial Class EnseiLanc
     Inherits System.Windows.Forms.Form
 

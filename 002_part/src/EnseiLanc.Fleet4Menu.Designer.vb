@@ -1,3 +1,4 @@
+' EnseiLanc's controls: the rest of 第四艦隊, the detail labels and the first entries of 条件確認のみ.
 Partial Public Class EnseiLanc
     Inherits System.Windows.Forms.Form
 

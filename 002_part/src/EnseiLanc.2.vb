@@ -1,4 +1,0 @@
-Partial Public Class EnseiLanc
-    Inherits System.Windows.Forms.Form
-
-End Class
