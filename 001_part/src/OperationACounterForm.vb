@@ -29,7 +29,7 @@ Public Class OperationACounterForm
     ''' Counts are loaded without a cap, so a stored value above its target stays above it until a
     ''' down press or an edit.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OperationACounterForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         h1 = My.Settings.s2
