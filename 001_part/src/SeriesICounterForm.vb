@@ -1,6 +1,5 @@
 Public Class SeriesICounterForm
 
-    Private hs1 As Long
     Sub ResetCount() 'リセット
 
         My.Settings.s6 = 0
