@@ -6,10 +6,6 @@
 ''' </summary>
 Public Class Free
     ''' <summary>
-    ''' Indexes 0 to 9 match rows 1 to 10. The declared bound of 10 gives eleven slots.
-    ''' </summary>
-    Dim Counts(10) As Long
-    ''' <summary>
     ''' Last target loaded by Free_Load or accepted by each row's TextChanged handler, used to put
     ''' the box back after rejected input. Index 0 is row 1.
     ''' </summary>
@@ -35,9 +31,8 @@ Public Class Free
     ''' </summary>
     Sub ResetCounters()
         Index = 0
-        ' Slots 0 to 9 are the ten rows; slot 10 of each array is left as is.
+        ' Slots 0 to 9 are the ten rows; slot 10 is left as is.
         Do While Index <= 9
-            Counts(Index) = 0
             PreviousTargets(Index) = 0
             Index = Index + 1
         Loop
